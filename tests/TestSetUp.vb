@@ -1,0 +1,23 @@
+' What the tests share: the notes folder under the tests' own HOME, and the program's own
+' default instances of its forms, which the forms use to reach each other.
+Module TestSetUp
+    Public ReadOnly NotesFolder As String = Environment.GetFolderPath(Environment.SpecialFolder.Personal) & "/My Jubiho Notes"
+
+    Public Sub FreshNotes()
+        If IO.Directory.Exists(NotesFolder) Then IO.Directory.Delete(NotesFolder, True)
+    End Sub
+
+    Public Function ShowMain() As Global.Jubiho.JMain
+        Dim main = Global.Jubiho.My.MyProject.Forms.JMain
+        main.Show()
+        Application.DoEvents()
+        Return main
+    End Function
+
+    Public Sub CloseForms()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            f.Dispose()
+        Next
+        Application.DoEvents()
+    End Sub
+End Module
