@@ -17,9 +17,9 @@ Public Class DeleteNotes
         NoteList.Items.Clear()
         Dim path As String = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\My Jubiho Notes"
         For Each foundFile As String In Directory.GetFiles(path)
-            ' Keeps the text after the last backslash: "...\My Jubiho Notes\Shopping" gives
-            ' "Shopping".
-            Dim notename As String = foundFile.Substring(foundFile.LastIndexOf("\") + 1)
+            ' Keeps the file's name: "...\My Jubiho Notes\Shopping" gives "Shopping", whichever
+            ' separator the path holds.
+            Dim notename As String = IO.Path.GetFileName(foundFile)
             Dim Itm As New ListViewItem
             Itm.Text = notename
             Itm.ImageIndex = 0

@@ -1,3 +1,6 @@
+' The forms run on one thread at a time, as in the program.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' What the tests share: the notes folder under the tests' own HOME, and the program's own
 ' default instances of its forms, which the forms use to reach each other.
 Module TestSetUp
