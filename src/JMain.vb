@@ -9,6 +9,10 @@ Public Class JMain
         LoadNotes()
         CountNotes()
         NoteList.Text = "To-Do List"
+        ' The image that Options leaves for the saved theme; the designer's is the yellow one.
+        If My.Settings.CTheme = "ThemeGray" Then ToolStrip2.BackgroundImage = My.Resources.gray_bottom
+        ' About checks for a new version when it opens; owned by this window, it stays in front.
+        If My.Settings.AutoUpdate Then About.Show(Me)
     End Sub
 
     Public Sub LoadNotes()

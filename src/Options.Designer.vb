@@ -190,7 +190,6 @@ Partial Class Options
         '
         Me.ThemeYellow.AutoSize = True
         Me.ThemeYellow.BackColor = System.Drawing.Color.Transparent
-        Me.ThemeYellow.Checked = True
         Me.ThemeYellow.Font = New System.Drawing.Font("Segoe UI", 10.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.ThemeYellow.Location = New System.Drawing.Point(42, 164)
         Me.ThemeYellow.Name = "ThemeYellow"

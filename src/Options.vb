@@ -8,6 +8,10 @@ Public Class Options
         ' Setting Checked raises CheckWindows_CheckedChanged, so when StartWindows is true,
         ' opening the dialog rewrites the Run entry with the current path.
         CheckWindows.Checked = CBool(My.Settings.StartWindows)
+        cUpdates.Checked = CBool(My.Settings.AutoUpdate)
+        ' The saved theme's button is checked here, not in the designer, where checking Yellow
+        ' would raise its handler and overwrite CTheme before this line reads it.
+        If My.Settings.CTheme = "ThemeGray" Then ThemeGray.Checked = True Else ThemeYellow.Checked = True
         ' The combo is a DropDownList, so this Text only sticks because "Sample Title" is among
         ' its items.
         NoteTitles.Text = "Sample Title"

@@ -2,7 +2,7 @@ Public Class DeleteNotesTests
     Implements IDisposable
 
     Public Sub New()
-        TestSetUp.FreshNotes()
+        TestSetUp.StartFresh()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
