@@ -1,8 +1,8 @@
 Public Class AboutTests
-    Implements IDisposable
+    Inherits FormsTest
 
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TestSetUp.CloseForms()
+    Public Overrides Sub Dispose()
+        MyBase.Dispose()
         Net.WebRequest.DefaultWebProxy = Nothing
     End Sub
 
@@ -33,7 +33,7 @@ Public Class AboutTests
 
     ' Opens About anew and waits for its check, which runs on its timer.
     Private Function CheckedAbout() As Global.Jubiho.About
-        TestSetUp.CloseForms()
+        CloseForms()
         Dim about = Global.Jubiho.My.MyProject.Forms.About
         about.Show()
         Dim giveUp = DateTime.Now.AddSeconds(20)

@@ -1,20 +1,12 @@
 Public Class DeleteNotesTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestSetUp.StartFresh()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TestSetUp.CloseForms()
-    End Sub
+    Inherits FormsTest
 
     <Fact>
     Public Sub DeletesTheChosenNoteAndKeepsTheMainWindowInStep()
-        IO.Directory.CreateDirectory(TestSetUp.NotesFolder)
-        IO.File.WriteAllText(TestSetUp.NotesFolder & "/Shopping", "milk")
-        IO.File.WriteAllText(TestSetUp.NotesFolder & "/Ideas", "")
-        Dim main = TestSetUp.ShowMain()
+        IO.Directory.CreateDirectory(NotesFolder)
+        IO.File.WriteAllText(NotesFolder & "/Shopping", "milk")
+        IO.File.WriteAllText(NotesFolder & "/Ideas", "")
+        Dim main = ShowMain()
         main.NoteList.Text = "Shopping"
         Dim dialog = Global.Jubiho.My.MyProject.Forms.DeleteNotes
         dialog.Show()
@@ -22,7 +14,7 @@ Public Class DeleteNotesTests
         Assert.Equal({"Ideas", "Shopping"}, dialog.NoteList.Items.Cast(Of ListViewItem).Select(Function(i) i.Text).OrderBy(Function(t) t))
         dialog.NoteList.FindItemWithText("Shopping").Selected = True
         dialog.Button1.PerformClick()
-        Assert.False(IO.File.Exists(TestSetUp.NotesFolder & "/Shopping"))
+        Assert.False(IO.File.Exists(NotesFolder & "/Shopping"))
         Assert.Equal({"Ideas"}, dialog.NoteList.Items.Cast(Of ListViewItem).Select(Function(i) i.Text))
         Assert.Equal({"Ideas", "To-Do List"}, main.NoteList.Items.Cast(Of String)())
         Assert.Equal("2 notes", main.NoteCount.Text)

@@ -1,19 +1,11 @@
 Public Class OptionsTests
-    Implements IDisposable
-
-    Public Sub New()
-        TestSetUp.StartFresh()
-    End Sub
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        TestSetUp.CloseForms()
-    End Sub
+    Inherits FormsTest
 
     <Fact>
     Public Sub StartWithWindowsWritesAndRemovesTheRunValue()
         ' The key that Windows always has; Mono's own registry lacks it.
         Dim run = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
-        TestSetUp.ShowMain()
+        ShowMain()
         Dim options = Global.Jubiho.My.MyProject.Forms.Options
         options.Show()
 
@@ -26,7 +18,7 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub ChosenThemeAndUpdateCheckAreShownAfterARestart()
-        Dim main = TestSetUp.ShowMain()
+        Dim main = ShowMain()
         Dim options = Global.Jubiho.My.MyProject.Forms.Options
         options.Show()
         options.ThemeGray.PerformClick()
@@ -34,8 +26,8 @@ Public Class OptionsTests
         Assert.Equal(Gray, PixelOf(main))
         Assert.Equal("ThemeGray", Global.Jubiho.My.MySettings.Default.CTheme)
 
-        TestSetUp.CloseForms()
-        main = TestSetUp.ShowMain()
+        CloseForms()
+        main = ShowMain()
         Assert.Equal(Gray, PixelOf(main))
         Assert.True(Global.Jubiho.My.MyProject.Forms.About.Visible)
         options = Global.Jubiho.My.MyProject.Forms.Options
