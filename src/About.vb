@@ -47,8 +47,8 @@ Public Class About
         End If
             If urlOk = 1 Then
                 Try
-                    Dim reader As New XmlTextReader("http://www.notes-site.example/jubiho/version.xml")
-                    ' A DOCTYPE in the file raises an exception, which the empty Catch swallows.
+                    Using reader As New XmlTextReader("http://www.notes-site.example/jubiho/version.xml")
+                    ' A DOCTYPE in the file raises an exception, which the Catch shows as an error.
                     reader.DtdProcessing = DtdProcessing.Prohibit
                     reader.Read()
                     While Not (reader.EOF)
@@ -74,9 +74,11 @@ Public Class About
                             Exit While
                         End If
                     End While
-                    reader.Close()
+                    End Using
                 Catch e As Exception
-
+                    pLoader.Image = My.Resources.static_load
+                    vInformation.ForeColor = Color.Red
+                    vInformation.Text = "An error occured while checking the update"
                 End Try
             Else
                 pLoader.Image = My.Resources.static_load
