@@ -35,6 +35,7 @@ Public Class Options
         Dim startup As Microsoft.Win32.RegistryKey
         startup = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         startup.SetValue(name, path)
+        startup.Close()
         Exit Sub
 
     End Sub
@@ -45,6 +46,7 @@ Public Class Options
         ' Passing False makes deleting a missing value a no-op, so unchecking without an entry
         ' does not throw.
         startup.DeleteValue(name, False)
+        startup.Close()
         Exit Sub
 
     End Sub

@@ -3,17 +3,19 @@ Public Class OptionsTests
 
     <Fact>
     Public Sub StartWithWindowsWritesAndRemovesTheRunValue()
-        ' The key that Windows always has; Mono's own registry lacks it.
-        Dim run = Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run")
+        ' The key that Windows always has; Mono's own registry lacks it. Each check opens it anew,
+        ' as Options closes its own handle.
+        Const run = "HKEY_CURRENT_USER\Software\Microsoft\Windows\CurrentVersion\Run"
+        Microsoft.Win32.Registry.CurrentUser.CreateSubKey("Software\Microsoft\Windows\CurrentVersion\Run").Close()
         ShowMain()
         Dim options = Global.Jubiho.My.MyProject.Forms.Options
         options.Show()
 
         options.CheckWindows.Checked = True
-        Assert.EndsWith("Jubiho.exe", CStr(run.GetValue("Jubiho")))
+        Assert.EndsWith("Jubiho.exe", CStr(Microsoft.Win32.Registry.GetValue(run, "Jubiho", Nothing)))
         Assert.True(Global.Jubiho.My.MySettings.Default.StartWindows)
         options.CheckWindows.Checked = False
-        Assert.Null(run.GetValue("Jubiho"))
+        Assert.Null(Microsoft.Win32.Registry.GetValue(run, "Jubiho", Nothing))
     End Sub
 
     <Fact>
