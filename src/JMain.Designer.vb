@@ -22,6 +22,7 @@ Partial Class JMain
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
         Me.NoteTitle = New System.Windows.Forms.ToolStripTextBox()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
@@ -32,21 +33,37 @@ Partial Class JMain
         Me.DeleteButton = New System.Windows.Forms.ToolStripButton()
         Me.OptionsButton = New System.Windows.Forms.ToolStripButton()
         Me.NoteText = New System.Windows.Forms.TextBox()
+        Me.ToolStrip1.SuspendLayout()
         Me.ToolStrip2.SuspendLayout()
         Me.SuspendLayout()
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.AutoSize = False
+        Me.ToolStrip1.BackgroundImage = Global.Jubiho.My.Resources.Resources.yellow_top
+        Me.ToolStrip1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NoteTitle, Me.ToolStripSeparator1, Me.NoteList, Me.AddNote})
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
+        Me.ToolStrip1.Size = New System.Drawing.Size(784, 43)
+        Me.ToolStrip1.TabIndex = 0
+        Me.ToolStrip1.Text = "ToolStrip1"
         '
         'ToolStrip2
         '
         Me.ToolStrip2.AutoSize = False
         Me.ToolStrip2.BackgroundImage = Global.Jubiho.My.Resources.Resources.yellow_bottom
         Me.ToolStrip2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.Bottom
         Me.ToolStrip2.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NoteTitle, Me.ToolStripSeparator1, Me.NoteList, Me.AddNote, Me.NoteCount, Me.AboutButton, Me.DeleteButton, Me.OptionsButton})
-        Me.ToolStrip2.Location = New System.Drawing.Point(0, 0)
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NoteCount, Me.AboutButton, Me.DeleteButton, Me.OptionsButton})
+        Me.ToolStrip2.Location = New System.Drawing.Point(0, 431)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
-        Me.ToolStrip2.Size = New System.Drawing.Size(784, 43)
-        Me.ToolStrip2.TabIndex = 0
+        Me.ToolStrip2.Size = New System.Drawing.Size(784, 30)
+        Me.ToolStrip2.TabIndex = 2
         Me.ToolStrip2.Text = "ToolStrip2"
         '
         'NoteTitle
@@ -85,7 +102,7 @@ Partial Class JMain
         'NoteCount
         '
         Me.NoteCount.Name = "NoteCount"
-        Me.NoteCount.Size = New System.Drawing.Size(49, 40)
+        Me.NoteCount.Size = New System.Drawing.Size(49, 27)
         Me.NoteCount.Text = "0 notes"
         '
         'AboutButton
@@ -93,7 +110,7 @@ Partial Class JMain
         Me.AboutButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.AboutButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.AboutButton.Name = "AboutButton"
-        Me.AboutButton.Size = New System.Drawing.Size(44, 40)
+        Me.AboutButton.Size = New System.Drawing.Size(44, 27)
         Me.AboutButton.Text = "About"
         '
         'DeleteButton
@@ -101,7 +118,7 @@ Partial Class JMain
         Me.DeleteButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.DeleteButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.DeleteButton.Name = "DeleteButton"
-        Me.DeleteButton.Size = New System.Drawing.Size(81, 40)
+        Me.DeleteButton.Size = New System.Drawing.Size(81, 27)
         Me.DeleteButton.Text = "Delete Notes"
         '
         'OptionsButton
@@ -109,7 +126,7 @@ Partial Class JMain
         Me.OptionsButton.Alignment = System.Windows.Forms.ToolStripItemAlignment.Right
         Me.OptionsButton.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Text
         Me.OptionsButton.Name = "OptionsButton"
-        Me.OptionsButton.Size = New System.Drawing.Size(53, 40)
+        Me.OptionsButton.Size = New System.Drawing.Size(53, 27)
         Me.OptionsButton.Text = "Options"
         '
         'NoteText
@@ -120,7 +137,7 @@ Partial Class JMain
         Me.NoteText.Multiline = True
         Me.NoteText.Name = "NoteText"
         Me.NoteText.ScrollBars = System.Windows.Forms.ScrollBars.Vertical
-        Me.NoteText.Size = New System.Drawing.Size(784, 418)
+        Me.NoteText.Size = New System.Drawing.Size(784, 388)
         Me.NoteText.TabIndex = 1
         '
         'JMain
@@ -129,17 +146,21 @@ Partial Class JMain
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.ClientSize = New System.Drawing.Size(784, 461)
         Me.Controls.Add(Me.NoteText)
+        Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.ToolStrip2)
         Me.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(162, Byte))
         Me.Name = "JMain"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Text = "Jubiho"
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
         Me.ToolStrip2.ResumeLayout(False)
         Me.ToolStrip2.PerformLayout()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
     End Sub
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
     Friend WithEvents NoteTitle As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator

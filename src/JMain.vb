@@ -9,8 +9,8 @@ Public Class JMain
         LoadNotes()
         CountNotes()
         NoteList.Text = "To-Do List"
-        ' The image that Options leaves for the saved theme; the designer's is the yellow one.
-        If My.Settings.CTheme = "ThemeGray" Then ToolStrip2.BackgroundImage = My.Resources.gray_bottom
+        ' The images that Options leaves for the saved theme; the designer's are the yellow ones.
+        If My.Settings.CTheme = "ThemeGray" Then ToolStrip1.BackgroundImage = My.Resources.gray_top : ToolStrip2.BackgroundImage = My.Resources.gray_bottom
         ' About checks for a new version when it opens; owned by this window, it stays in front.
         If My.Settings.AutoUpdate Then About.Show(Me)
     End Sub

@@ -72,8 +72,8 @@ Public Class Options
     Private Sub ThemeYellow_CheckedChanged_1(sender As Object, e As EventArgs) Handles ThemeYellow.CheckedChanged
 
         If ThemeYellow.Checked = True Then
-            JMain.ToolStrip2.BackgroundImage = My.Resources.yellow_top
-            JMain.ToolStrip2.BackgroundImageLayout = ImageLayout.Stretch
+            JMain.ToolStrip1.BackgroundImage = My.Resources.yellow_top
+            JMain.ToolStrip1.BackgroundImageLayout = ImageLayout.Stretch
             JMain.ToolStrip2.BackgroundImage = My.Resources.yellow_bottom
             JMain.ToolStrip2.BackgroundImageLayout = ImageLayout.Stretch
             My.Settings.CTheme = "ThemeYellow"
@@ -84,8 +84,8 @@ Public Class Options
     Private Sub ThemeGray_CheckedChanged(sender As Object, e As EventArgs) Handles ThemeGray.CheckedChanged
 
         If ThemeGray.Checked = True Then
-            JMain.ToolStrip2.BackgroundImage = My.Resources.gray_top
-            JMain.ToolStrip2.BackgroundImageLayout = ImageLayout.Stretch
+            JMain.ToolStrip1.BackgroundImage = My.Resources.gray_top
+            JMain.ToolStrip1.BackgroundImageLayout = ImageLayout.Stretch
             JMain.ToolStrip2.BackgroundImage = My.Resources.gray_bottom
             JMain.ToolStrip2.BackgroundImageLayout = ImageLayout.Stretch
             My.Settings.CTheme = "ThemeGray"
