@@ -31,7 +31,7 @@ Partial Class Options
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.ToolStrip2 = New System.Windows.Forms.ToolStrip()
-        Me.ToolStripComboBox1 = New System.Windows.Forms.ToolStripTextBox()
+        Me.ToolStripTextBox2 = New System.Windows.Forms.ToolStripTextBox()
         Me.ToolStripSeparator4 = New System.Windows.Forms.ToolStripSeparator()
         Me.NoteTitles = New System.Windows.Forms.ToolStripComboBox()
         Me.ToolStripButton2 = New System.Windows.Forms.ToolStripButton()
@@ -137,7 +137,7 @@ Partial Class Options
         Me.ToolStrip2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ToolStrip2.Dock = System.Windows.Forms.DockStyle.None
         Me.ToolStrip2.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
-        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripComboBox1, Me.ToolStripSeparator4, Me.NoteTitles, Me.ToolStripButton2})
+        Me.ToolStrip2.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripTextBox2, Me.ToolStripSeparator4, Me.NoteTitles, Me.ToolStripButton2})
         Me.ToolStrip2.Location = New System.Drawing.Point(114, 155)
         Me.ToolStrip2.Name = "ToolStrip2"
         Me.ToolStrip2.RenderMode = System.Windows.Forms.ToolStripRenderMode.System
@@ -145,13 +145,13 @@ Partial Class Options
         Me.ToolStrip2.TabIndex = 89
         Me.ToolStrip2.Text = "ToolStrip2"
         '
-        'ToolStripComboBox1
+        'ToolStripTextBox2
         '
-        Me.ToolStripComboBox1.Font = New System.Drawing.Font("Segoe UI", 10.0!)
-        Me.ToolStripComboBox1.Margin = New System.Windows.Forms.Padding(15, 0, 5, 0)
-        Me.ToolStripComboBox1.Name = "ToolStripComboBox1"
-        Me.ToolStripComboBox1.Size = New System.Drawing.Size(210, 43)
-        Me.ToolStripComboBox1.Text = "Sample Text"
+        Me.ToolStripTextBox2.Font = New System.Drawing.Font("Segoe UI", 10.0!)
+        Me.ToolStripTextBox2.Margin = New System.Windows.Forms.Padding(15, 0, 5, 0)
+        Me.ToolStripTextBox2.Name = "ToolStripTextBox2"
+        Me.ToolStripTextBox2.Size = New System.Drawing.Size(210, 43)
+        Me.ToolStripTextBox2.Text = "Sample Text"
         '
         'ToolStripSeparator4
         '
@@ -378,7 +378,7 @@ Partial Class Options
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
     Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
     Friend WithEvents ToolStrip2 As System.Windows.Forms.ToolStrip
-    Friend WithEvents ToolStripComboBox1 As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents ToolStripTextBox2 As System.Windows.Forms.ToolStripTextBox
     Friend WithEvents ToolStripSeparator4 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents NoteTitles As System.Windows.Forms.ToolStripComboBox
     Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
