@@ -7,8 +7,8 @@ Public Class Options
         On Error Resume Next
         ' Setting Checked raises CheckWindows_CheckedChanged, so when StartWindows is true,
         ' opening the dialog rewrites the Run entry with the current path.
-        CheckWindows.Checked = CBool(My.Settings.StartWindows)
-        cUpdates.Checked = CBool(My.Settings.AutoUpdate)
+        CheckWindows.Checked = My.Settings.StartWindows
+        cUpdates.Checked = My.Settings.AutoUpdate
         ' The saved theme's button is checked here, not in the designer, where checking Yellow
         ' would raise its handler and overwrite CTheme before this line reads it.
         If My.Settings.CTheme = "ThemeGray" Then ThemeGray.Checked = True Else ThemeYellow.Checked = True
@@ -21,10 +21,10 @@ Public Class Options
     Private Sub CheckWindows_CheckedChanged(sender As Object, e As EventArgs) Handles CheckWindows.CheckedChanged
 
         If CheckWindows.Checked = True Then
-            My.Settings.StartWindows = CBool(CheckWindows.Checked)
+            My.Settings.StartWindows = CheckWindows.Checked
             AddCurrentKey("Jubiho", AppDomain.CurrentDomain.BaseDirectory + "Jubiho.exe")
         ElseIf CheckWindows.Checked = False Then
-            My.Settings.StartWindows = CBool(CheckWindows.Checked)
+            My.Settings.StartWindows = CheckWindows.Checked
             RemoveCurrentKey("Jubiho")
         End If
 
@@ -36,7 +36,6 @@ Public Class Options
         startup = Microsoft.Win32.Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows\CurrentVersion\Run", True)
         startup.SetValue(name, path)
         startup.Close()
-        Exit Sub
 
     End Sub
     Private Sub RemoveCurrentKey(name As String)
@@ -47,7 +46,6 @@ Public Class Options
         ' does not throw.
         startup.DeleteValue(name, False)
         startup.Close()
-        Exit Sub
 
     End Sub
 
@@ -55,11 +53,11 @@ Public Class Options
     Private Sub cUpdates_CheckedChanged(sender As Object, e As EventArgs) Handles cUpdates.CheckedChanged
 
         If cUpdates.Checked = True Then
-            My.Settings.AutoUpdate = CBool(cUpdates.Checked)
+            My.Settings.AutoUpdate = cUpdates.Checked
             My.Settings.Save()
 
         ElseIf cUpdates.Checked = False Then
-            My.Settings.AutoUpdate = CBool(cUpdates.Checked)
+            My.Settings.AutoUpdate = cUpdates.Checked
             My.Settings.Save()
         End If
 
