@@ -22,16 +22,16 @@ Public Class About
         If url.ToLower.StartsWith("www.") Then
             url = "http://" & url
         End If
-        Dim OldResponse As HttpWebResponse = Nothing
+        Dim Response As HttpWebResponse = Nothing
         Try
             Dim Request As HttpWebRequest = DirectCast(WebRequest.Create(url), HttpWebRequest)
-            OldResponse = Request.GetResponse()
+            Response = Request.GetResponse()
             result = True
         Catch ex As Exception
             result = False
         Finally
-            If OldResponse IsNot Nothing Then
-                OldResponse.Close()
+            If Response IsNot Nothing Then
+                Response.Close()
             End If
         End Try
         Return result
