@@ -38,26 +38,18 @@ Public Class About
     End Function
 
     Private Sub ReadUpdate()
-        Dim urlOk As String
         ' The file is fetched twice: here as a probe, and below for reading.
         If UrlIsValid("http://www.notes-site.example/jubiho/version.xml") = True Then
-            urlOk = 1
-        Else
-            urlOk = 0
-        End If
-            If urlOk = 1 Then
-                Try
-                    Using reader As New XmlTextReader("http://www.notes-site.example/jubiho/version.xml")
+            Try
+                Using reader As New XmlTextReader("http://www.notes-site.example/jubiho/version.xml")
                     ' A DOCTYPE in the file raises an exception, which the Catch shows as an error.
                     reader.DtdProcessing = DtdProcessing.Prohibit
                     reader.Read()
                     While Not (reader.EOF)
                         reader.Read()
                         If reader.IsStartElement Then
-                            Dim attr As String
-                            attr = reader.GetAttribute("LastVersion")
+                            LastVersion = reader.GetAttribute("LastVersion")
                             reader.Read()
-                            LastVersion = attr
                             ' Exact string match against the label text, so the file must hold the
                             ' same form, such as "Version 1.1".
                             If LastVersion = vNumber.Text Then
@@ -74,17 +66,17 @@ Public Class About
                             Exit While
                         End If
                     End While
-                    End Using
-                Catch e As Exception
-                    pLoader.Image = My.Resources.static_load
-                    vInformation.ForeColor = Color.Red
-                    vInformation.Text = "An error occured while checking the update"
-                End Try
-            Else
+                End Using
+            Catch e As Exception
                 pLoader.Image = My.Resources.static_load
                 vInformation.ForeColor = Color.Red
                 vInformation.Text = "An error occured while checking the update"
-            End If
+            End Try
+        Else
+            pLoader.Image = My.Resources.static_load
+            vInformation.ForeColor = Color.Red
+            vInformation.Text = "An error occured while checking the update"
+        End If
     End Sub
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
